@@ -9,7 +9,7 @@ Public Class ConvertIconMain
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         ' Modal; the main window waits until the About box closes.
-        Form5.ShowDialog()
+        AboutBox.ShowDialog()
     End Sub
     Private Sub ContactToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ContactToolStripMenuItem.Click
         contact.ShowDialog()

@@ -93,9 +93,9 @@ Public Class ProgramTests
     <Fact>
     Public Sub AboutShowsTheAssemblyInformationAndOkClosesIt()
         Dim seen = ProgramRun.Run("HelpToolStripMenuItem", "AboutToolStripMenuItem")
-        Assert.Contains("Form5: About ConvertIcon Desktop", seen)
+        Assert.Contains("AboutBox: About ConvertIcon Desktop", seen)
         Assert.Contains("LabelProductName: ConvertIcon Desktop", seen)
-        Assert.Contains("LabelVersion: Version " & GetType(ConvertIcon_Desktop.Form5).Assembly.GetName().Version.ToString(), seen)
+        Assert.Contains("LabelVersion: Version " & GetType(ConvertIcon_Desktop.AboutBox).Assembly.GetName().Version.ToString(), seen)
         Assert.Contains("LabelCopyright: Copyright © BranoVel Software 2009-2010", seen)
         Assert.Contains("LabelCompanyName: BranoVel Software", seen)
         Assert.Contains("TextBoxDescription: " & Credit, seen)

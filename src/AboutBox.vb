@@ -1,6 +1,6 @@
-Public NotInheritable Class Form5
+Public NotInheritable Class AboutBox
 
-    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub AboutBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Set the title of the form.
         Dim applicationTitle As String
         ' Without an assembly title, the caption falls back to the assembly name minus any
