@@ -24,7 +24,7 @@ Partial Class ConvertIconMain
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ConvertIconMain))
         Me.AxShockwaveFlash1 = New AxShockwaveFlashObjects.AxShockwaveFlash
-        Me.Label2 = New System.Windows.Forms.Label
+        Me.LabelCredit = New System.Windows.Forms.Label
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -44,14 +44,14 @@ Partial Class ConvertIconMain
         Me.AxShockwaveFlash1.Size = New System.Drawing.Size(554, 519)
         Me.AxShockwaveFlash1.TabIndex = 0
         '
-        'Label2
+        'LabelCredit
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(32, 550)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(460, 13)
-        Me.Label2.TabIndex = 2
-        Me.Label2.Text = "Program Created By BranoVel Software 2009-2010, Script For The Convert Icon By Pu" & _
+        Me.LabelCredit.AutoSize = True
+        Me.LabelCredit.Location = New System.Drawing.Point(32, 550)
+        Me.LabelCredit.Name = "LabelCredit"
+        Me.LabelCredit.Size = New System.Drawing.Size(460, 13)
+        Me.LabelCredit.TabIndex = 2
+        Me.LabelCredit.Text = "Program Created By BranoVel Software 2009-2010, Script For The Convert Icon By Pu" & _
             "nkLabs"
         '
         'FileToolStripMenuItem
@@ -100,7 +100,7 @@ Partial Class ConvertIconMain
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(553, 564)
-        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.LabelCredit)
         Me.Controls.Add(Me.AxShockwaveFlash1)
         Me.Controls.Add(Me.MenuStrip2)
         Me.Cursor = System.Windows.Forms.Cursors.Default
@@ -115,7 +115,7 @@ Partial Class ConvertIconMain
 
     End Sub
     Friend WithEvents AxShockwaveFlash1 As AxShockwaveFlashObjects.AxShockwaveFlash
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LabelCredit As System.Windows.Forms.Label
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -87,7 +87,7 @@ Public Class ProgramTests
         Assert.Contains("File > Exit", seen)
         Assert.Contains("Help > About, Contact", seen)
         Assert.Contains("AxShockwaveFlash1: ", seen)
-        Assert.Contains("Label2: " & Credit, seen)
+        Assert.Contains("LabelCredit: " & Credit, seen)
     End Sub
 
     <Fact>
